@@ -39,7 +39,7 @@ Public Class AVImark
         End Try
         '192.168.2.40
         Try
-            My.Computer.Network.Ping("192.168.2.40")
+            My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
             Label3.ForeColor = Color.Green
             Label3.Text = "Available (192.168.2.40)"
         Catch
@@ -65,7 +65,7 @@ Public Class AVImark
             End Try
             '192.168.2.40
             Try
-                My.Computer.Network.Ping("192.168.2.40")
+                My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
                 Label3.ForeColor = Color.Green
                 Label3.Text = "Available (192.168.2.40)"
             Catch
@@ -139,7 +139,7 @@ Public Class AVImark
         End Try
         '192.168.2.40
         Try
-            My.Computer.Network.Ping("192.168.2.40")
+            My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
             Label3.ForeColor = Color.Green
             Label3.Text = "Available (192.168.2.40)"
         Catch

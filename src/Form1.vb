@@ -191,7 +191,7 @@ Public Class Form1
 
     Private Sub Printer192168280ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Printer192168280ToolStripMenuItem.Click
         Try
-            My.Computer.Network.Ping("192.168.2.80")
+            My.Computer.Network.Ping(My.Settings.PrinterAddress)
 
             MsgBox("Ping reply: Success!")
         Catch

@@ -42,6 +42,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.80")>  _
+        Public ReadOnly Property PrinterAddress() As String
+            Get
+                Return CType(Me("PrinterAddress"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("192.168.2.40")>  _
+        Public ReadOnly Property AVImarkServerAddress() As String
+            Get
+                Return CType(Me("AVImarkServerAddress"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
