@@ -1,0 +1,36 @@
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly window As New Form1()
+
+    Public Sub New()
+        window.Show()
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsVersionComputerNameAndInternetIndicator()
+        Assert.Equal("Version: " + GetType(Form1).Assembly.GetName().Version.ToString(), window.Label1.Text)
+        Assert.Equal(Environment.MachineName, window.Label7.Text, ignoreCase:=True)
+        Assert.Equal("Disconnected", window.Label6.Text)
+        Assert.Equal(Color.Red, window.Label6.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub SvcNetworkOpensNetworkInformationOfThisMachine()
+        window.Button2.PerformClick()
+        Dim info = Application.OpenForms.OfType(Of NetworkInformationSVC).Single()
+        Assert.Contains(Environment.MachineName, info.Label1.Text, StringComparison.OrdinalIgnoreCase)
+        Dim addresses = Net.NetworkInformation.NetworkInterface.GetAllNetworkInterfaces().
+            SelectMany(Function(n) n.GetIPProperties().UnicastAddresses).Select(Function(a) a.Address.ToString())
+        Assert.Contains(addresses, Function(a) info.Label4.Text.Contains(a))
+    End Sub
+
+    <Fact>
+    Public Sub CamerasSaysNoneAssigned()
+        Assert.Equal("No cameras assigned.", MessageOf(Sub() window.CamerasnotAvailableToolStripMenuItem.PerformClick()))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+End Class
