@@ -4,6 +4,7 @@ Public Class Form1Tests
     Private ReadOnly window As New Form1()
 
     Public Sub New()
+        UseTestConfig()
         window.Show()
     End Sub
 
@@ -28,6 +29,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub CamerasSaysNoneAssigned()
         Assert.Equal("No cameras assigned.", MessageOf(Sub() window.CamerasnotAvailableToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub PrinterPingRepliesFromThePrinterAddress()
+        Assert.Equal("Ping reply: Success!", MessageOf(Sub() window.Printer192168280ToolStripMenuItem.PerformClick()))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

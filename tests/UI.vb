@@ -6,6 +6,17 @@
 ''' </summary>
 Module UI
 
+    ''' <summary>
+    ''' Gives the program's settings the values of this test project's config. Mono's settings
+    ''' provider reads the entry assembly's config, and xunit's test domain has no entry assembly.
+    ''' </summary>
+    Sub UseTestConfig()
+        Dim section = CType(Configuration.ConfigurationManager.GetSection("applicationSettings/Support_Center.My.MySettings"), Configuration.ClientSettingsSection)
+        For Each setting As Configuration.SettingElement In section.Settings
+            Global.Support_Center.My.MySettings.Default(setting.Name) = setting.Value.ValueXml.InnerText
+        Next
+    End Sub
+
     ''' <summary>Raises a control's or timer's own event, such as OnClick or OnTick.</summary>
     Sub Raise(target As Object, method As String, e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
