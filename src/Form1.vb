@@ -215,9 +215,7 @@ Public Class Form1
 
     Private Sub CrystalDiskInfoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CrystalDiskInfoToolStripMenuItem.Click
         Try
-            ' Visual Basic does not treat backslash as an escape, so each doubled backslash is
-            ' passed to the shell as two characters.
-            Process.Start("\\cdi\\cdi.exe")
+            Process.Start("cdi\cdi.exe")
         Catch ex As Exception
             MsgBox("Error F004: Unable to load file.")
         Finally
@@ -285,7 +283,7 @@ Public Class Form1
         ' Cleaner
 
         Try
-            Process.Start("\\cc\\CCleaner.exe")
+            Process.Start("cc\CCleaner.exe")
         Catch ex As Exception
             MsgBox("Error F007: Unable to load file.")
 
