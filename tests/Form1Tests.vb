@@ -36,6 +36,19 @@ Public Class Form1Tests
         Assert.Equal("Ping reply: Success!", MessageOf(Sub() window.Printer192168280ToolStripMenuItem.PerformClick()))
     End Sub
 
+    <Fact>
+    Public Sub AboutOpensFromTheMenuAndItsExitClosesIt()
+        window.AboutToolStripMenuItem.PerformClick()
+        Dim about = Application.OpenForms.OfType(Of About).Single()
+        Assert.Equal("About", about.Text)
+        Assert.Equal({"Business Support Center - Harbourview Clinic", "Contoso Tech", "Business Solutions", "Northwind IT", "555-555-0199", "www.itprovider.example", "Harbor Animal Clinic"},
+                     {about.Label1.Text, about.Label2.Text, about.Label3.Text, about.Label4.Text, about.Label5.Text, about.Label6.Text, about.Label7.Text})
+        about.ExitToolStripMenuItem.PerformClick()
+        Assert.True(about.IsDisposed)
+        window.AboutToolStripMenuItem.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of About).Single().Visible)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         CloseAll()
     End Sub
