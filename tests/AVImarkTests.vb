@@ -1,11 +1,14 @@
 Public Class AVImarkTests
     Implements IDisposable
 
-    Private ReadOnly window As New AVImark()
+    Private ReadOnly main As New Form1()
+    Private ReadOnly window As AVImark
 
     Public Sub New()
         UseTestConfig()
-        window.Show()
+        main.Show()
+        main.AviMarkToolStripMenuItem.PerformClick()
+        window = Application.OpenForms.OfType(Of AVImark).Single()
     End Sub
 
     <Fact>
