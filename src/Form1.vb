@@ -140,7 +140,11 @@ Public Class Form1
     End Sub
 
     Private Sub ResetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("cmd_restart.bat")
+        Try
+            System.Diagnostics.Process.Start("cmd_restart.bat")
+        Catch ex As Exception
+            MsgBox("Error F008: Unable to load file.")
+        End Try
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

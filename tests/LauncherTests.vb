@@ -41,6 +41,7 @@ Public Class LauncherTests
     Public Sub AMissingProgramShowsItsErrorCodeAndTheWindowsGoOn()
         Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Assert.Equal("Error F003: Unable to load file.", MessageOf(Sub() Raise(main.PictureBox1, "OnClick", EventArgs.Empty)))
+        Assert.Equal("Error F008: Unable to load file.", MessageOf(Sub() main.ResetToolStripMenuItem.PerformClick()))
         Assert.True(main.Visible)
 
         Assert.Equal("Error: Could not open 'Avimark.lnk' in C:\", MessageOf(Sub() avimark.Button1.PerformClick()))
