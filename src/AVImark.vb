@@ -30,7 +30,7 @@ Public Class AVImark
             ' This runs once at start whatever the check box state, replacing "Testing
             ' Connection..." before the first tick. It matches the tick and Refresh tests, so keep
             ' the three in step.
-            My.Computer.Network.Ping("Server")
+            If Not My.Computer.Network.Ping("Server") Then Throw New Exception("No reply")
             Label2.ForeColor = Color.Green
             Label2.Text = "Available (\\Server)"
         Catch
@@ -39,7 +39,7 @@ Public Class AVImark
         End Try
         '192.168.2.40
         Try
-            My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
+            If Not My.Computer.Network.Ping(My.Settings.AVImarkServerAddress) Then Throw New Exception("No reply")
             Label3.ForeColor = Color.Green
             Label3.Text = "Available (192.168.2.40)"
         Catch
@@ -56,7 +56,7 @@ Public Class AVImark
             Try
                 ' Each Ping blocks the UI thread until a reply or timeout, so an unreachable host
                 ' freezes the form for that wait.
-                My.Computer.Network.Ping("Server")
+                If Not My.Computer.Network.Ping("Server") Then Throw New Exception("No reply")
                 Label2.ForeColor = Color.Green
                 Label2.Text = "Available (\\Server)"
             Catch
@@ -65,7 +65,7 @@ Public Class AVImark
             End Try
             '192.168.2.40
             Try
-                My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
+                If Not My.Computer.Network.Ping(My.Settings.AVImarkServerAddress) Then Throw New Exception("No reply")
                 Label3.ForeColor = Color.Green
                 Label3.Text = "Available (192.168.2.40)"
             Catch
@@ -130,7 +130,7 @@ Public Class AVImark
     Private Sub LinkLabel1_LinkClicked_2(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         '\\Server Network Test
         Try
-            My.Computer.Network.Ping("Server")
+            If Not My.Computer.Network.Ping("Server") Then Throw New Exception("No reply")
             Label2.ForeColor = Color.Green
             Label2.Text = "Available (\\Server)"
         Catch
@@ -139,7 +139,7 @@ Public Class AVImark
         End Try
         '192.168.2.40
         Try
-            My.Computer.Network.Ping(My.Settings.AVImarkServerAddress)
+            If Not My.Computer.Network.Ping(My.Settings.AVImarkServerAddress) Then Throw New Exception("No reply")
             Label3.ForeColor = Color.Green
             Label3.Text = "Available (192.168.2.40)"
         Catch

@@ -59,7 +59,7 @@ Public Class Form1
         'internet connection indicator
         Try
             ' Ping runs on the UI thread, so the form does not respond until it returns.
-            My.Computer.Network.Ping("www.google.com")
+            If Not My.Computer.Network.Ping("www.google.com") Then Throw New Exception("No reply")
 
             Label6.ForeColor = Color.Green
             Label6.Text = "Connected"
@@ -172,7 +172,7 @@ Public Class Form1
     Private Sub InternetConnectionTest_Tick(sender As Object, e As EventArgs) Handles InternetConnectionTest.Tick
         'internet connection indicator
         Try
-            My.Computer.Network.Ping("www.google.com")
+            If Not My.Computer.Network.Ping("www.google.com") Then Throw New Exception("No reply")
 
             Label6.ForeColor = Color.Green
             Label6.Text = "Connected"
@@ -195,7 +195,7 @@ Public Class Form1
 
     Private Sub Printer192168280ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Printer192168280ToolStripMenuItem.Click
         Try
-            My.Computer.Network.Ping(My.Settings.PrinterAddress)
+            If Not My.Computer.Network.Ping(My.Settings.PrinterAddress) Then Throw New Exception("No reply")
 
             MsgBox("Ping reply: Success!")
         Catch

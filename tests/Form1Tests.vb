@@ -34,6 +34,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub PrinterPingRepliesFromThePrinterAddress()
         Assert.Equal("Ping reply: Success!", MessageOf(Sub() window.Printer192168280ToolStripMenuItem.PerformClick()))
+        Global.Support_Center.My.MySettings.Default("PrinterAddress") = "203.0.113.1"
+        Assert.Equal("Ping reply: Fail.", MessageOf(Sub() window.Printer192168280ToolStripMenuItem.PerformClick()))
     End Sub
 
     <Fact>
