@@ -35,7 +35,7 @@ Partial Class AVImark
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.AVIButton = New System.Windows.Forms.Timer(Me.components)
+        Me.StatusReset = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -133,9 +133,9 @@ Partial Class AVImark
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "Status: Idle"
         '
-        'AVIButton
+        'StatusReset
         '
-        Me.AVIButton.Interval = 1000
+        Me.StatusReset.Interval = 1000
         '
         'AVImark
         '
@@ -173,5 +173,5 @@ Partial Class AVImark
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents AVIButton As System.Windows.Forms.Timer
+    Friend WithEvents StatusReset As System.Windows.Forms.Timer
 End Class

@@ -9,9 +9,9 @@ Public Class AVImark
             Label4.Text = "Status: Idle"
         Catch
             MsgBox("Error: Could not open 'Avimark.lnk' in C:\")
-            ' This leaves "Loading..." showing, and the AVIButton timer resets it to idle after
+            ' This leaves "Loading..." showing, and the StatusReset timer resets it to idle after
             ' its 1000 ms interval.
-            AVIButton.Enabled = True
+            StatusReset.Enabled = True
         End Try
     End Sub
 
@@ -148,13 +148,13 @@ Public Class AVImark
         End Try
     End Sub
 
-    Private Sub AVIButton_Tick(sender As Object, e As EventArgs)
+    Private Sub StatusReset_Tick(sender As Object, e As EventArgs)
 
     End Sub
 
-    Private Sub AVIButton_Tick_1(sender As Object, e As EventArgs) Handles AVIButton.Tick
+    Private Sub StatusReset_Tick_1(sender As Object, e As EventArgs) Handles StatusReset.Tick
         Label4.Text = "Status: Idle"
         ' Disabling here makes the timer fire once per failed launch.
-        AVIButton.Enabled = False
+        StatusReset.Enabled = False
     End Sub
 End Class
