@@ -276,7 +276,7 @@ Public Class Form1
 
     Private Sub EventViewerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EventViewerToolStripMenuItem.Click
         Try
-            Process.Start("C:\\Windows\\System32\\eventvwr.msc")
+            Process.Start("C:\Windows\System32\eventvwr.msc")
         Catch ex As Exception
             MsgBox("Error F006: Unable to load file.")
         Finally
