@@ -1,4 +1,3 @@
-Imports System
 Public Class About
     ''' <summary>
     ''' Close disposes a modeless window; after ShowDialog, the caller disposes it.
